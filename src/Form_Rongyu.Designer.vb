@@ -1,0 +1,96 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class Form_Rongyu
+    Inherits System.Windows.Forms.Form
+#Region "Windows 窗体设计器生成的代码 "
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents _cb_aliveS_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents _cb_enabled_0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents bt_writeRongyu As System.Windows.Forms.Button
+    Friend WithEvents bt_readRongyu As System.Windows.Forms.Button
+    Friend WithEvents _Line1_39 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_38 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_16 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_15 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_7 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_6 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_37 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_36 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_17 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_16 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_15 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_14 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_13 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_12 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_11 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_10 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_9 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_8 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_7 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_6 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_5 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_4 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_3 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_2 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_35 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_34 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_33 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_32 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_31 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_30 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_29 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_28 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_27 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_26 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_25 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_24 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_23 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_22 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_21 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_20 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_19 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_18 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_17 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_14 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_13 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_12 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_11 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_10 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_9 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_8 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_5 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_4 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_3 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_2 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label16_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label15_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label14_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label11_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label10_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label9_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label8_1 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_1 As System.Windows.Forms.Label
+    Friend WithEvents _Line1_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label16_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label15_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label14_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label11_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label10_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label9_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label8_0 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_0 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label11 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label14 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label15 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label16 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label7 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label8 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Friend WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+#End Region
+End Class
