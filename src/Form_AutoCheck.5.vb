@@ -169,7 +169,7 @@ ErrorHandler:
 	End Sub
 	
 	
-	Private Sub ReadCmd()
+	Public Sub ReadCmd()
 		On Error GoTo ErrorHandler
 		Dim i, j As Short
 		Dim strTmp As String

@@ -333,7 +333,7 @@ Hell:
 		CopyMemoryToByte(lCmd(1), lAQOut, 2)
 		
 		If g_bCOM Then
-			g_CommVar.TrsCmdLen = 24
+			g_CommVar.TrsCmdLen = 40
 			g_CommVar.ReceiveStrLen = 24
 			ReDim g_CrcData.StrBuf(g_CommVar.TrsCmdLen - 1)
 			' A double quote is the command character for writing output values.

@@ -939,4 +939,168 @@ Partial Friend Class Form_Resend
         Me._txt_portS_8.RightToLeft = System.Windows.Forms.RightToLeft.No
     End Sub
 
+	Private Sub Form_Resend_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Dim i As Short
+		cb_resendCount.Items.Clear()
+		For i = 0 To 20
+			cb_resendCount.Items.Add(Trim(Str(i)))
+		Next i
+		cb_resendCount.SelectedIndex = 0
+		' Each list's index is the value written to and read from the frame.
+		For i = 0 To 19
+			For Each List As System.Windows.Forms.ComboBox In New System.Windows.Forms.ComboBox() {cb_protocolS(i), cb_protocolD(i)}
+				List.Items.Clear()
+				List.Items.Add("ModbusRTU")
+				List.Items.Add("ModbusASCII")
+				List.Items.Add("ModbusTCP")
+				List.SelectedIndex = 0
+			Next
+			For Each List As System.Windows.Forms.ComboBox In New System.Windows.Forms.ComboBox() {cb_infS(i), cb_infD(i)}
+				List.Items.Clear()
+				List.Items.Add("COM1")
+				List.Items.Add("COM2")
+				List.Items.Add("以太网")
+				List.SelectedIndex = 0
+			Next
+			For Each Box As System.Windows.Forms.TextBox In New System.Windows.Forms.TextBox() {txt_serialS(i), txt_ipS0(i), txt_ipS1(i), txt_ipS2(i), txt_ipS3(i), txt_portS(i), txt_serialD(i), txt_ipD0(i), txt_ipD1(i), txt_ipD2(i), txt_ipD3(i), txt_portD(i)}
+				Box.Text = "0"
+			Next
+			ShowInterface(i)
+		Next i
+	End Sub
+
+	Private Sub cb_infS_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cb_infS.SelectedIndexChanged
+		ShowInterface(cb_infS.GetIndex(eventSender))
+	End Sub
+
+	Private Sub cb_infD_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cb_infD.SelectedIndexChanged
+		ShowInterface(cb_infD.GetIndex(eventSender))
+	End Sub
+
+	''' <summary>
+	''' The serial address box and the four IP boxes with the port share one place in each group:
+	''' the Ethernet interface (index 2) shows the IP boxes and the port, a COM port the address.
+	''' </summary>
+	Private Sub ShowInterface(ByVal Index As Short)
+		Dim bNetS As Boolean = cb_infS(Index).SelectedIndex = 2
+		Dim bNetD As Boolean = cb_infD(Index).SelectedIndex = 2
+		txt_serialS(Index).Visible = Not bNetS
+		txt_ipS0(Index).Visible = bNetS
+		txt_ipS1(Index).Visible = bNetS
+		txt_ipS2(Index).Visible = bNetS
+		txt_ipS3(Index).Visible = bNetS
+		txt_portS(Index).Visible = bNetS
+		txt_serialD(Index).Visible = Not bNetD
+		txt_ipD0(Index).Visible = bNetD
+		txt_ipD1(Index).Visible = bNetD
+		txt_ipD2(Index).Visible = bNetD
+		txt_ipD3(Index).Visible = bNetD
+		txt_portD(Index).Visible = bNetD
+	End Sub
+
+	Private Sub bt_resendSlave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bt_resendSlave.Click
+		Form_Resend_Slave.Show()
+	End Sub
+
+	''' <summary>Queues read code 79 on either link, as the sibling windows do.</summary>
+	Private Sub bt_readResend_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bt_readResend.Click
+		If Form1.optComm(0).Checked = True Or Form1.optComm(1).Checked = True Then
+			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 79
+		End If
+	End Sub
+
+	Private Sub bt_writeResend_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bt_writeResend.Click
+		If Form1.optComm(0).Checked = True Or Form1.optComm(1).Checked = True Then
+			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 80
+		End If
+	End Sub
+
+	''' <summary>
+	''' Fills the window from a 404-byte resend frame: byte 3 the number of groups, then 20 groups
+	''' of 20 bytes from byte 4, source then destination, each protocol, interface, serial address
+	''' (2), IP (4) and port (2). Errors are logged and leave later fields unchanged.
+	''' </summary>
+	Public Sub OnReadResend()
+		On Error GoTo ErrHandler
+		Dim buf(403) As Byte
+		Dim i As Short
+		If Form1.optComm(0).Checked = True Then
+			CopyMemoryByte(buf(0), g_CrcData.StrBuf(0), 404)
+		Else
+			CopyMemoryByte(buf(0), g_ReceiveData(9), 404)
+		End If
+		cb_resendCount.SelectedIndex = buf(3)
+		For i = 0 To 19
+			ShowGroup(buf, 4 + i * 20, cb_protocolS(i), cb_infS(i), txt_serialS(i), txt_ipS0(i), txt_ipS1(i), txt_ipS2(i), txt_ipS3(i), txt_portS(i))
+			ShowGroup(buf, 14 + i * 20, cb_protocolD(i), cb_infD(i), txt_serialD(i), txt_ipD0(i), txt_ipD1(i), txt_ipD2(i), txt_ipD3(i), txt_portD(i))
+		Next i
+		Exit Sub
+ErrHandler:
+		Dim nFileNum As Short
+		nFileNum = FreeFile()
+		FileOpen(nFileNum, "DUT7000ErrorLog.ini", OpenMode.Append)
+		PrintLine(nFileNum, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """OnReadResend(Form_Resend)""", """" & My.Application.Info.Title & """")
+		FileClose(nFileNum)
+	End Sub
+
+	Private Sub ShowGroup(ByVal buf() As Byte, ByVal n As Short, ByVal cbProtocol As System.Windows.Forms.ComboBox, ByVal cbInf As System.Windows.Forms.ComboBox, ByVal txtSerial As System.Windows.Forms.TextBox, ByVal txtIp0 As System.Windows.Forms.TextBox, ByVal txtIp1 As System.Windows.Forms.TextBox, ByVal txtIp2 As System.Windows.Forms.TextBox, ByVal txtIp3 As System.Windows.Forms.TextBox, ByVal txtPort As System.Windows.Forms.TextBox)
+		Dim iTemp As Short
+		cbProtocol.SelectedIndex = buf(n)
+		cbInf.SelectedIndex = buf(n + 1)
+		CopyMemoryShort(iTemp, buf(n + 2), 2)
+		txtSerial.Text = Trim(Str(iTemp))
+		txtIp0.Text = Trim(Str(buf(n + 4)))
+		txtIp1.Text = Trim(Str(buf(n + 5)))
+		txtIp2.Text = Trim(Str(buf(n + 6)))
+		txtIp3.Text = Trim(Str(buf(n + 7)))
+		CopyMemoryShort(iTemp, buf(n + 8), 2)
+		txtPort.Text = Trim(Str(GetUintVal(iTemp)))
+	End Sub
+
+	''' <summary>
+	''' Builds the frame OnReadResend reads and sends it; a conversion error is logged before
+	''' anything is sent.
+	''' </summary>
+	Public Sub WriteResend()
+		On Error GoTo ErrHandler
+		Dim buf(403) As Byte
+		Dim i As Short
+		buf(3) = CByte(cb_resendCount.SelectedIndex)
+		For i = 0 To 19
+			PutGroup(buf, 4 + i * 20, cb_protocolS(i), cb_infS(i), txt_serialS(i), txt_ipS0(i), txt_ipS1(i), txt_ipS2(i), txt_ipS3(i), txt_portS(i))
+			PutGroup(buf, 14 + i * 20, cb_protocolD(i), cb_infD(i), txt_serialD(i), txt_ipD0(i), txt_ipD1(i), txt_ipD2(i), txt_ipD3(i), txt_portD(i))
+		Next i
+		If Form1.optComm(0).Checked = True Then
+			g_CommVar.TrsCmdLen = 408
+			g_CommVar.ReceiveStrLen = 7
+			ReDim g_CrcData.StrBuf(g_CommVar.TrsCmdLen - 1)
+			g_CrcData.StrBuf(2) = 79
+			CopyMemoryByte(g_CrcData.StrBuf(3), buf(3), 401)
+			Form1.SendCommand()
+		Else
+			ReDim g_WriteData(400)
+			CopyMemoryByte(g_WriteData(0), buf(3), 401)
+			Form1.WriteCmd()
+		End If
+		Exit Sub
+ErrHandler:
+		Dim nFileNum As Short
+		nFileNum = FreeFile()
+		FileOpen(nFileNum, "DUT7000ErrorLog.ini", OpenMode.Append)
+		PrintLine(nFileNum, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """WriteResend(Form_Resend)""", """" & My.Application.Info.Title & """")
+		FileClose(nFileNum)
+	End Sub
+
+	Private Sub PutGroup(ByVal buf() As Byte, ByVal n As Short, ByVal cbProtocol As System.Windows.Forms.ComboBox, ByVal cbInf As System.Windows.Forms.ComboBox, ByVal txtSerial As System.Windows.Forms.TextBox, ByVal txtIp0 As System.Windows.Forms.TextBox, ByVal txtIp1 As System.Windows.Forms.TextBox, ByVal txtIp2 As System.Windows.Forms.TextBox, ByVal txtIp3 As System.Windows.Forms.TextBox, ByVal txtPort As System.Windows.Forms.TextBox)
+		buf(n) = CByte(cbProtocol.SelectedIndex)
+		buf(n + 1) = CByte(cbInf.SelectedIndex)
+		CopyMemoryToByte(buf(n + 2), CShort(txtSerial.Text), 2)
+		buf(n + 4) = CByte(txtIp0.Text)
+		buf(n + 5) = CByte(txtIp1.Text)
+		buf(n + 6) = CByte(txtIp2.Text)
+		buf(n + 7) = CByte(txtIp3.Text)
+		CopyMemoryToByte(buf(n + 8), GetIntValFromLong(CInt(txtPort.Text)), 2)
+	End Sub
 End Class
