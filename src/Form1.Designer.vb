@@ -98,13 +98,13 @@ Partial Class Form1
 		AddButton(Me.cmdResume, "参数恢复", 6)
 		AddButton(Me.cmdAutoCheck, "模拟量校准", 7)
 		AddButton(Me.cmdSlaveInfo, "从设备信息", 8)
-		Me.lblStatus.Location = New System.Drawing.Point(8, 206)
+		Me.lblStatus.Location = New System.Drawing.Point(8, 240)
 		Me.lblStatus.Size = New System.Drawing.Size(440, 20)
 		Me.Timer1.Interval = 50
 		Me.Timer2.Interval = 2000
 		Me.Controls.Add(Me.Frame1)
 		Me.Controls.Add(Me.lblStatus)
-		Me.ClientSize = New System.Drawing.Size(456, 232)
+		Me.ClientSize = New System.Drawing.Size(456, 266)
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.MaximizeBox = False
 		Me.Name = "Form1"
@@ -125,8 +125,8 @@ Partial Class Form1
 	End Sub
 	Private Sub AddButton(ByVal Button As System.Windows.Forms.Button, ByVal Caption As String, ByVal Row As Integer)
 		Button.Text = Caption
-		Button.Location = New System.Drawing.Point(300, 8 + Row * 22)
-		Button.Size = New System.Drawing.Size(148, 21)
+		Button.Location = New System.Drawing.Point(300, 8 + Row * 26)
+		Button.Size = New System.Drawing.Size(148, 25)
 		Me.Controls.Add(Button)
 	End Sub
 #End Region
