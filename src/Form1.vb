@@ -317,7 +317,7 @@ ErrHandler:
 	''' </summary>
 	Private Sub Request(ByVal Service As Byte, ByVal Data() As Byte)
 		Dim Header As Integer = IIf(Service = &HC, 16, 18)
-		Dim DataLen As Integer = IIf(Data Is Nothing, 0, UBound(Data) + 1)
+		Dim DataLen As Integer = If(Data Is Nothing, 0, Data.Length)
 		Dim Frame(Header + DataLen - 1) As Byte
 		If Service = &HC Then
 			g_ReadMessageID = (g_ReadMessageID + 1) And &H7FFF

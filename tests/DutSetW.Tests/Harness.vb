@@ -6,9 +6,19 @@
 ''' </summary>
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>All tests share the one Form1 and stand-in; the stand-in is stopped after the last.</summary>
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppCollection), IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopDevice()
+    End Sub
+End Class
+
 Friend Module Harness
     Public MainForm As Form1
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly DeviceLines As New List(Of String)
     Public SerialPath As String
     Public ReadOnly DevicePort As Integer = 11000
     Private Device As Diagnostics.Process
@@ -28,7 +38,6 @@ Friend Module Harness
         ui.IsBackground = True
         ui.Start()
         ready.WaitOne()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() StopDevice()
     End Sub
 
     ''' <summary>Clicks Yes or OK on any open message box and keeps its text.</summary>
@@ -82,6 +91,7 @@ Friend Module Harness
     End Sub
 
     Public Sub StartDevice()
+        StopDevice()
         Runs += 1
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "dutsetw-" & Diagnostics.Process.GetCurrentProcess().Id)
         IO.Directory.CreateDirectory(dir)
@@ -99,7 +109,12 @@ Friend Module Harness
         Device.StandardOutput.ReadLine()
         Dim drain As New Thread(New ThreadStart(Sub()
                                     Dim p = Device
-                                    While p.StandardOutput.ReadLine() IsNot Nothing
+                                    Dim line = p.StandardOutput.ReadLine()
+                                    While line IsNot Nothing
+                                        SyncLock DeviceLines
+                                            DeviceLines.Add(line)
+                                        End SyncLock
+                                        line = p.StandardOutput.ReadLine()
                                     End While
                                 End Sub))
         drain.IsBackground = True
@@ -114,6 +129,26 @@ Friend Module Harness
         For Each p In {Device, Socat}
             If p IsNot Nothing AndAlso Not p.HasExited Then p.Kill() : p.WaitForExit()
         Next
+    End Sub
+
+    ''' <summary>The text boxes of a window, depth first, with the names the designer gave them.</summary>
+    Public Function TextBoxes(ByVal parent As Control) As List(Of TextBox)
+        Dim found As New List(Of TextBox)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is TextBox Then found.Add(c)
+            found.AddRange(TextBoxes(c))
+        Next
+        Return found
+    End Function
+
+    Public Function Texts(ByVal boxes As IEnumerable(Of TextBox)) As String()
+        Return Ui(Function() boxes.Select(Function(b) b.Text).ToArray())
+    End Function
+
+    ''' <summary>Clicks a button and waits until the queue has run empty.</summary>
+    Public Sub Run(ByVal button As Button)
+        Ui(Sub() button.PerformClick())
+        WaitIdle()
     End Sub
 
     ''' <summary>The lines appended to DUT7000ErrorLog.ini since the given count.</summary>

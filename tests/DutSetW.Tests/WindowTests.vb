@@ -1,10 +1,11 @@
 ''' <summary>Form1 opens each window and its Load runs.</summary>
+<Collection("App")>
 Public Class WindowTests
     <Fact>
     Public Sub EachWindowOpensFromForm1WithoutLoggedError()
         Dim before = LogLines().Length
         Ui(Sub() MainForm.cmdCtrl.PerformClick())
-        Assert.Equal("停止", Ui(Function() Forms.Form_Ctrl.cb_Run.Text))
+        Assert.Equal("停止", Ui(Function() Forms.Form_Ctrl.cb_Run.Items(0)))
         Assert.Equal(3, Ui(Function() Forms.Form_Ctrl.cb_writeFBD.Items.Count))
         Ui(Sub() MainForm.cmdSM.PerformClick())
         Assert.Equal("SMD256", Ui(Function() Forms.Form_SM.lb_sm(0).Text))
