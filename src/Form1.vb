@@ -38,8 +38,10 @@ Friend Class Form1
 		Form_Resend.Show()
 	End Sub
 
+	''' <summary>Form_ZigBee keeps its controls disabled until ShowZigbee, so its values are read first.</summary>
 	Private Sub cmdZigBee_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdZigBee.Click
 		Form_ZigBee.Show()
+		Push(IIf(optComm(0).Checked, 57, 176))
 	End Sub
 
 	Private Sub cmdHighInOut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHighInOut.Click
@@ -380,9 +382,17 @@ ErrHandler:
 				FillSlaveInfo()
 		End Select
 		lblStatus.Text = "通讯成功"
+		Timer2.Enabled = False
+		Timer1.Enabled = True
+		Exit Sub
 ErrHandler:
 		Timer2.Enabled = False
 		Timer1.Enabled = True
+		Dim ErrorNumber As Short
+		ErrorNumber = FreeFile()
+		FileOpen(ErrorNumber, "DUT7000ErrorLog.ini", OpenMode.Append)
+		PrintLine(ErrorNumber, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """OnReply(Form1)""", """" & My.Application.Info.Title & """")
+		FileClose(ErrorNumber)
 	End Sub
 
 	''' <summary>The data of a read reply: serial from StrBuf(3), Ethernet from byte 12.</summary>
@@ -473,8 +483,8 @@ ErrHandler:
 
 	''' <summary>
 	''' Refills the 16 rows, eight bytes each as WriteSlaveRow sends them. Each box is emptied and
-	''' filled while disabled, so SlaveInfoForm takes the text as loaded, not edited; the row-15
-	''' scan number comes last and gives the window back.
+	''' filled while disabled, so SlaveInfoForm takes the text as loaded, not edited, and nothing is
+	''' left to write; the row-15 scan number comes last and gives the window back.
 	''' </summary>
 	Private Sub FillSlaveInfo()
 		Dim Data() As Byte = ReplyData(128)
@@ -492,6 +502,7 @@ ErrHandler:
 				g_Change(Row) = False
 				.Label6(Row).BackColor = System.Drawing.ColorTranslator.FromOle(RGB(212, 208, 200))
 			Next
+			.Command1.Enabled = False
 			.CheckTimer.Enabled = False
 		End With
 	End Sub

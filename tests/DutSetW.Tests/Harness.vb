@@ -48,9 +48,8 @@ Friend Module Harness
             SyncLock Messages
                 Messages.Add(CStr(text.GetValue(f)))
             End SyncLock
-            For Each b As Button In f.Controls.OfType(Of Button)()
-                If b.DialogResult = DialogResult.Yes Or b.DialogResult = DialogResult.OK Then b.PerformClick() : Exit For
-            Next
+            ' Mono puts Yes or OK first.
+            f.Controls.OfType(Of Button)().First().PerformClick()
         Next
     End Sub
 
@@ -87,7 +86,10 @@ Friend Module Harness
     ''' <summary>Chooses the link: 0 serial, 1 Ethernet; starts the stand-in if it is not running.</summary>
     Public Sub UseLink(ByVal link As Integer)
         If Device Is Nothing OrElse Device.HasExited Then StartDevice()
-        Ui(Sub() MainForm.optComm(link).Checked = True)
+        Ui(Sub()
+               MainForm.Enabled = True
+               MainForm.optComm(link).Checked = True
+           End Sub)
     End Sub
 
     Public Sub StartDevice()
