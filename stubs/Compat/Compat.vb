@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 
     ''' <summary>Controls of one kind under one name, each at the index the designer gave it.</summary>
-    Public MustInherit Class BaseControlArray
+    Public MustInherit Class BaseControlArray(Of T As Control)
         Inherits Component
         Implements ISupportInitialize
 
@@ -30,13 +30,20 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Throw New ArgumentException("The control is not in this array.")
         End Function
 
+        Default Public ReadOnly Property Item(ByVal index As Short) As T
+            Get
+                Return CType(Controls(index), T)
+            End Get
+        End Property
+
         Public ReadOnly Property Count() As Short
             Get
                 Return CShort(Controls.Count)
             End Get
         End Property
 
-        Protected MustOverride Sub HookUpEvents(ByVal o As Control)
+        Protected Overridable Sub HookUpEvents(ByVal o As Control)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -46,92 +53,58 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     End Class
 
     Public Class TextBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of TextBox)
         Public Event TextChanged As EventHandler
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As TextBox
-            Get
-                Return CType(Controls(index), TextBox)
-            End Get
-        End Property
         Protected Overrides Sub HookUpEvents(ByVal o As Control)
             AddHandler o.TextChanged, Sub(sender, e) RaiseEvent TextChanged(sender, e)
         End Sub
     End Class
 
     Public Class LabelArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of Label)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
-        End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As Label
-            Get
-                Return CType(Controls(index), Label)
-            End Get
-        End Property
-        Protected Overrides Sub HookUpEvents(ByVal o As Control)
         End Sub
     End Class
 
     Public Class GroupBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of GroupBox)
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
-        End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As GroupBox
-            Get
-                Return CType(Controls(index), GroupBox)
-            End Get
-        End Property
-        Protected Overrides Sub HookUpEvents(ByVal o As Control)
         End Sub
     End Class
 
     Public Class ComboBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of ComboBox)
         Public Event SelectedIndexChanged As EventHandler
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As ComboBox
-            Get
-                Return CType(Controls(index), ComboBox)
-            End Get
-        End Property
         Protected Overrides Sub HookUpEvents(ByVal o As Control)
             AddHandler CType(o, ComboBox).SelectedIndexChanged, Sub(sender, e) RaiseEvent SelectedIndexChanged(sender, e)
         End Sub
     End Class
 
     Public Class CheckBoxArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of CheckBox)
         Public Event CheckStateChanged As EventHandler
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As CheckBox
-            Get
-                Return CType(Controls(index), CheckBox)
-            End Get
-        End Property
         Protected Overrides Sub HookUpEvents(ByVal o As Control)
             AddHandler CType(o, CheckBox).CheckStateChanged, Sub(sender, e) RaiseEvent CheckStateChanged(sender, e)
         End Sub
     End Class
 
     Public Class RadioButtonArray
-        Inherits BaseControlArray
+        Inherits BaseControlArray(Of RadioButton)
         Public Event CheckedChanged As EventHandler
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
         End Sub
-        Default Public ReadOnly Property Item(ByVal index As Short) As RadioButton
-            Get
-                Return CType(Controls(index), RadioButton)
-            End Get
-        End Property
         Protected Overrides Sub HookUpEvents(ByVal o As Control)
             AddHandler CType(o, RadioButton).CheckedChanged, Sub(sender, e) RaiseEvent CheckedChanged(sender, e)
         End Sub
