@@ -173,10 +173,15 @@ Friend Class Form1
 		End Select
 		Exit Sub
 ErrHandler:
+		WriteErrorLog("RunCommand(Form1)")
+	End Sub
+
+	''' <summary>Appends the current error to DUT7000ErrorLog.ini, as the windows do.</summary>
+	Private Sub WriteErrorLog(ByVal Routine As String)
 		Dim ErrorNumber As Short
 		ErrorNumber = FreeFile()
 		FileOpen(ErrorNumber, "DUT7000ErrorLog.ini", OpenMode.Append)
-		PrintLine(ErrorNumber, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """RunCommand(Form1)""", """" & My.Application.Info.Title & """")
+		PrintLine(ErrorNumber, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """" & Routine & """", """" & My.Application.Info.Title & """")
 		FileClose(ErrorNumber)
 	End Sub
 
@@ -388,11 +393,7 @@ ErrHandler:
 ErrHandler:
 		Timer2.Enabled = False
 		Timer1.Enabled = True
-		Dim ErrorNumber As Short
-		ErrorNumber = FreeFile()
-		FileOpen(ErrorNumber, "DUT7000ErrorLog.ini", OpenMode.Append)
-		PrintLine(ErrorNumber, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """OnReply(Form1)""", """" & My.Application.Info.Title & """")
-		FileClose(ErrorNumber)
+		WriteErrorLog("OnReply(Form1)")
 	End Sub
 
 	''' <summary>The data of a read reply: serial from StrBuf(3), Ethernet from byte 12.</summary>
