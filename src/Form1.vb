@@ -220,6 +220,7 @@ ErrHandler:
 					If g_bCOM Then
 						.AQ_WriteDQ()
 					Else
+						g_DOState = IIf((g_AutoCheck And g_RecordTimes = 1) Or (g_ManualCheck And g_RecordManualTimes = 1), 255, 0)
 						ReDim g_WriteData(0)
 						g_WriteData(0) = g_DOState
 						.AQ_WriteCmd()

@@ -110,15 +110,14 @@ ErrorHandler:
                                 Text1.Text = "读AQ通道类型成功"
 							Case 18 'AQ 零点满度
 								If g_AutoAdjust Then
-                                    ' Here only steps 2 and 3 count as intermediate, and step 0
-                                    ' does not call CheckMVDQ. The serial path uses steps 2 to 5
-                                    ' and does call it.
-                                    If g_AdjustSteps = 2 Or g_AdjustSteps = 3 Then
+                                    ' Steps 2 to 5 are intermediate outputs, as on the serial path.
+                                    If g_AdjustSteps > 1 And g_AdjustSteps < 6 Then
 										Text1.Text = "输出AQ零点满度成功"
 									ElseIf g_AdjustSteps = 0 Then
 										g_AutoAdjust = False
 										Text1.Text = "写AQ零点满度成功"
 										Text1.Text = "自动校准完成"
+										Call CheckMVDQ()
                                     Else
                                         Text1.Text = "写AQ零点满度成功"
 									End If

@@ -177,9 +177,8 @@ L0:
             If g_ReadAIWTimes < 0 Or g_ReadAIWTimes > g_ReadATimes + 1 Then g_ReadAIWTimes = 0 '参数错误
         ElseIf g_ManualCheck And g_AutoAdjust = False And g_ManualAdjust = False Then
             For t_cnt = 0 To 1
-                ' The manual counter is shown reversed: 0 shows 20, 1 shows 10 and 2 shows 0. The
-                ' reading is still stored under the column with the same index as the counter.
-                txt_AQOut(t_cnt).Text = (2 - g_RecordManualTimes) * 10
+                ' The reading is stored under the column with the same index as the counter.
+                txt_AQOut(t_cnt).Text = g_RecordManualTimes * 10
                 t_index = t_cnt * 2
                 Call CopyMemoryShort(AQDataHy, t_ReceiveData(t_index), 2)
                 t_value = AQDataHy

@@ -456,8 +456,7 @@ Hell:
 			
 			If AQ_T_0(lAQEditIndex).Text <> "" Then
 				dTempAQI = CDbl(AQ_T_0(lAQEditIndex).Text)
-				' This range lies wholly below zero, so a reading of 0 is marked as out of range.
-				If dTempAQI < -3.5 Or dTempAQI > -1 Then
+				If dTempAQI < -3.5 Or dTempAQI > 1 Then
 					AQ_T_0(lAQEditIndex).BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
 				Else
 					AQ_T_0(lAQEditIndex).BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 255, 255))

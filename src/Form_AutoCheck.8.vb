@@ -64,14 +64,18 @@ Err_Renamed:
             If AQF_V(I).Text = "" Then Exit Sub
         Next
 
-        ' Reserve two slots, then fill both, so ControlVar ends on the last queued 213.
-        g_CommVar.ControlVar = g_CommVar.ControlVar + 2
+        ' Reserve four slots, then fill them backwards, so ControlVar ends on the last queued 213.
+        g_CommVar.ControlVar = g_CommVar.ControlVar + 4
         If g_bCOM Then
             g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
             g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
         Else
             g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
             g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
         End If
         g_ManualType = 3
         g_AdjustType = 2

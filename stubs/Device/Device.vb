@@ -141,7 +141,7 @@ Module Device
                 Case 20 : AQType = data(0)
                 Case 14 : DQState = data(0)
                 Case 21
-                    Outputs(0) = If(data(0) <> 0, 24, 0)
+                    Outputs(0) = If(data(0) <> 0, 20, 0)
                     Outputs(1) = Outputs(0)
                 Case 16
                     ' Serial outputs count 0.1 mA or 1/40 V, Ethernet outputs 1/1000.

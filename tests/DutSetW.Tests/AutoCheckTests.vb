@@ -34,6 +34,11 @@ Public Class AutoCheckTests
                   End Function)
     End Function
 
+    ''' <summary>True when both boxes of every column are white, that is in range.</summary>
+    Private Function White(ByVal ParamArray columns() As Func(Of Form_AutoCheck, Object)) As Boolean
+        Return Ui(Function() columns.All(Function(c) c(Form)(0).BackColor.ToArgb() = Drawing.Color.White.ToArgb() And c(Form)(1).BackColor.ToArgb() = Drawing.Color.White.ToArgb()))
+    End Function
+
     <Theory, InlineData(0), InlineData(1)>
     Public Sub SettingCurrentTypeWritesAndReadsItBack(ByVal link As Integer)
         Open(link)
@@ -72,13 +77,14 @@ Public Class AutoCheckTests
         Assert.Equal({"0.000 0.000", "10.000 10.000", "20.000 20.000"}, {Column(Function(f) f.AQ_V_0), Column(Function(f) f.AQ_V_10), Column(Function(f) f.AQ_V_20)})
     End Sub
 
-    <Fact>
-    Public Sub DQAutoCheckReadsTheOnAndOffState()
-        Open(0)
+    <Theory, InlineData(0), InlineData(1)>
+    Public Sub DQAutoCheckReadsTheOnAndOffState(ByVal link As Integer)
+        Open(link)
         Confirm(Function() Form.SetDQStyle)
         UiAsync(Sub() Form.DQAutoCheck.PerformClick())
         Assert.True(WaitFor(Function() Form.Text1.Text = "自动验证成功", 30))
-        Assert.Equal({"24.000 24.000", "0.000 0.000"}, {Column(Function(f) f.AQ_F_0), Column(Function(f) f.AQ_T_0)})
+        Assert.Equal({"20.000 20.000", "0.000 0.000"}, {Column(Function(f) f.AQ_F_0), Column(Function(f) f.AQ_T_0)})
+        Assert.True(White(Function(f) f.AQ_F_0, Function(f) f.AQ_T_0))
     End Sub
 
     <Theory, InlineData(0), InlineData(1)>
@@ -88,6 +94,7 @@ Public Class AutoCheckTests
         Run(Form.AutoAdjustM)
         Assert.Equal("自动校准完成", Ui(Function() Form.Text1.Text))
         Assert.Equal({"5.000 5.000", "15.000 15.000"}, {Column(Function(f) f.AQZ_M), Column(Function(f) f.AQF_M)})
+        Assert.True(White(Function(f) f.AQZ_M, Function(f) f.AQF_M))
         Confirm(Function() Form.SetVStyle)
         Run(Form.AutoAdjustV)
         Assert.Equal("自动校准完成", Ui(Function() Form.Text1.Text))
@@ -105,6 +112,7 @@ Public Class AutoCheckTests
         Ui(Sub() Form.ManualCheck20mA.PerformClick())
         Assert.Equal("停止", Ui(Function() Form.ManualCheck20mA.Text))
         Assert.True(WaitFor(Function() Form.AQ_M_20(1).Text = "20.000"))
+        Assert.Equal("20 20", Column(Function(f) f.txt_AQOut))
         Ui(Sub() Form.ManualCheck20mA.PerformClick())
         Assert.Equal("验证20", Ui(Function() Form.ManualCheck20mA.Text))
         WaitIdle()
@@ -152,7 +160,7 @@ Public Class AutoCheckTests
            End Sub)
         Run(Form.WriteTFV)
         lines = DeviceLines.Skip(sent).Where(Function(l) l.StartsWith("write 10003/18")).Select(Function(l) l.Substring(16, 8)).ToArray()
-        Assert.Equal({"01-68-42", "03-5C-44"}, lines)
+        Assert.Equal({"01-68-42", "03-5C-44", "00-70-17", "02-70-17"}, lines)
     End Sub
 
     <Fact>
