@@ -177,7 +177,7 @@ ErrHandler:
 	End Sub
 
 	''' <summary>Appends the current error to DUT7000ErrorLog.ini, as the windows do.</summary>
-	Private Sub WriteErrorLog(ByVal Routine As String)
+	Public Sub WriteErrorLog(ByVal Routine As String)
 		Dim ErrorNumber As Short
 		ErrorNumber = FreeFile()
 		FileOpen(ErrorNumber, "DUT7000ErrorLog.ini", OpenMode.Append)

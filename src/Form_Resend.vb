@@ -1038,11 +1038,7 @@ Partial Friend Class Form_Resend
 		Next i
 		Exit Sub
 ErrHandler:
-		Dim nFileNum As Short
-		nFileNum = FreeFile()
-		FileOpen(nFileNum, "DUT7000ErrorLog.ini", OpenMode.Append)
-		PrintLine(nFileNum, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """OnReadResend(Form_Resend)""", """" & My.Application.Info.Title & """")
-		FileClose(nFileNum)
+		Form1.WriteErrorLog("OnReadResend(Form_Resend)")
 	End Sub
 
 	Private Sub ShowGroup(ByVal buf() As Byte, ByVal n As Short, ByVal cbProtocol As System.Windows.Forms.ComboBox, ByVal cbInf As System.Windows.Forms.ComboBox, ByVal txtSerial As System.Windows.Forms.TextBox, ByVal txtIp0 As System.Windows.Forms.TextBox, ByVal txtIp1 As System.Windows.Forms.TextBox, ByVal txtIp2 As System.Windows.Forms.TextBox, ByVal txtIp3 As System.Windows.Forms.TextBox, ByVal txtPort As System.Windows.Forms.TextBox)
@@ -1086,11 +1082,7 @@ ErrHandler:
 		End If
 		Exit Sub
 ErrHandler:
-		Dim nFileNum As Short
-		nFileNum = FreeFile()
-		FileOpen(nFileNum, "DUT7000ErrorLog.ini", OpenMode.Append)
-		PrintLine(nFileNum, """" & Microsoft.VisualBasic.Compatibility.VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """WriteResend(Form_Resend)""", """" & My.Application.Info.Title & """")
-		FileClose(nFileNum)
+		Form1.WriteErrorLog("WriteResend(Form_Resend)")
 	End Sub
 
 	Private Sub PutGroup(ByVal buf() As Byte, ByVal n As Short, ByVal cbProtocol As System.Windows.Forms.ComboBox, ByVal cbInf As System.Windows.Forms.ComboBox, ByVal txtSerial As System.Windows.Forms.TextBox, ByVal txtIp0 As System.Windows.Forms.TextBox, ByVal txtIp1 As System.Windows.Forms.TextBox, ByVal txtIp2 As System.Windows.Forms.TextBox, ByVal txtIp3 As System.Windows.Forms.TextBox, ByVal txtPort As System.Windows.Forms.TextBox)
