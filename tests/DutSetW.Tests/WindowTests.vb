@@ -25,6 +25,7 @@ Public Class WindowTests
         Assert.Equal("电流输出", Ui(Function() Forms.Form_AutoCheck.cbAQType(0).Items(1)))
         Assert.False(Ui(Function() g_bCOM))
         Assert.True(Ui(Function() g_bFromAQ))
+        WaitIdle()
         Ui(Sub() Forms.Form_AutoCheck.Close())
         Ui(Sub() MainForm.cmdSlaveInfo.PerformClick())
         Assert.Equal("PEC7000", Ui(Function() Forms.SlaveInfoForm.ComboSlave(3).Items(7)))
