@@ -30,7 +30,7 @@ Partial Friend Class Form_AutoCheck
         t_lpData(4) = t_data(0)
         t_lpData(5) = t_data(1) '报文长度
 
-        g_ReadMessageID = CShort(g_ReadMessageID + 1)
+        If g_ReadMessageID = 32767 Then g_ReadMessageID = 0 Else g_ReadMessageID = CShort(g_ReadMessageID + 1)
         If g_ReadMessageID > 65535 Then g_ReadMessageID = 0
         ' Pads the value to four hex digits, so 0x5 becomes "0005". Only the lowest four digits
         ' are kept.
@@ -342,7 +342,7 @@ L0:
         t_lpData(1) = 0
         t_lpData(2) = 0
         t_lpData(3) = 0
-        g_WriteMessageID = CShort(g_WriteMessageID + 1)
+        If g_WriteMessageID = 32767 Then g_WriteMessageID = 0 Else g_WriteMessageID = CShort(g_WriteMessageID + 1)
         If g_WriteMessageID > 65535 Then g_WriteMessageID = 0
         dataHex = VB.Right("0000" & Hex(g_WriteMessageID), 4)
         For i = 0 To 1

@@ -62,6 +62,9 @@ Public Class AutoCheckTests
     Public Sub AutoCheckOfCurrentFillsTheThreePoints(ByVal link As Integer)
         Open(link)
         Confirm(Function() Form.SetMA)
+        ' The message IDs go on past 32767 as a long session takes them.
+        g_ReadMessageID = 32767
+        g_WriteMessageID = 32767
         Run(Form.AutoCheck)
         Assert.Equal("自动验证成功", Ui(Function() Form.Text1.Text))
         Assert.Equal({"0.000 0.000", "10.000 10.000", "20.000 20.000"}, {Column(Function(f) f.AQ_M_0), Column(Function(f) f.AQ_M_10), Column(Function(f) f.AQ_M_20)})
