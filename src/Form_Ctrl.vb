@@ -376,6 +376,13 @@ MyErrHandler:
         iTemp = CShort(txt_PS.Text)
         CopyMemoryToByte(buf(37), iTemp, 2)
 
+        For i As Short = 0 To 9
+            iTemp = CShort(txt_VKeepAddr(i).Text)
+            CopyMemoryToByte(buf(i * 4 + 79), iTemp, 2)
+            iTemp = CShort(txt_VKeepLen(i).Text)
+            CopyMemoryToByte(buf(i * 4 + 81), iTemp, 2)
+        Next
+
         For i As Short = 0 To 15
             lTemp = CInt(txt_SlaveADQ(i).Text)
             CopyMemoryIntToByte(buf(i * 4 + 119), lTemp, 4)
@@ -472,5 +479,6 @@ MyErrHandler:
         FileOpen(ErrorNumber, "DUT7000ErrorLog.ini", OpenMode.Append)
         PrintLine(ErrorNumber, """" & VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """WriteClock_S(Form1)""", """" & My.Application.Info.Title & """")
         FileClose(ErrorNumber)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 End Class

@@ -9,9 +9,8 @@ Public Class LinkTests
         UseLink(link)
         Dim form = Ui(Function() Forms.Form_Ctrl)
         Ui(Sub() form.Show())
-        ' txt_fbdCheck and txt_QAQ only show bytes kept from the last read, and WriteCtrl does not
-        ' send the V-area boxes.
-        Dim boxes = Ui(Function() TextBoxes(form).Where(Function(b) Not b.Name.Contains("VKeep") And b.Name <> "txt_fbdCheck" And b.Name <> "txt_QAQ").ToList())
+        ' txt_fbdCheck and txt_QAQ only show bytes kept from the last read.
+        Dim boxes = Ui(Function() TextBoxes(form).Where(Function(b) b.Name <> "txt_fbdCheck" And b.Name <> "txt_QAQ").ToList())
         Ui(Sub()
                For i = 0 To boxes.Count - 1
                    boxes(i).Text = CStr(link * 50 + i + 1)
@@ -115,7 +114,7 @@ Public Class LinkTests
     End Sub
 
     <Fact>
-    Public Sub EmptyControlFieldAbortsTheWriteAndLogs()
+    Public Sub EmptyControlFieldAbortsTheWriteLogsAndTellsTheUser()
         UseLink(1)
         Dim form = Ui(Function() Forms.Form_Ctrl)
         Ui(Sub()
@@ -125,9 +124,11 @@ Public Class LinkTests
            End Sub)
         Dim logged = LogLines().Length
         Dim sent = DeviceLines.Count
+        Messages.Clear()
         Run(form.bt_writeCtrl)
         Assert.Equal(logged + 1, LogLines().Length)
         Assert.Contains("WriteClock_S(Form1)", LogLines().Last())
+        Assert.Equal(1, Messages.Count)
         Assert.Equal(sent, DeviceLines.Count)
     End Sub
 
