@@ -360,6 +360,7 @@ ErrHandler:  '  错误处理
         FileOpen(nFileNum, "DUT7000ErrorLog.ini", OpenMode.Append)
         PrintLine(nFileNum, Chr(34) & Microsoft.VisualBasic.Compatibility.VB6.Support.Format(Now, "YYYY-MM-DD HH:MM:SS") & Chr(34), Chr(34) & "信息" & Chr(34), Chr(34) & Err.Description & Chr(34), Chr(34) & "DistributeVoltMeas(Form1)" & Chr(34), Chr(34) & My.Application.Info.Title & Chr(34))
         FileClose(nFileNum)
+        MsgBox("冗余设置写入失败：" & Err.Description, MsgBoxStyle.Exclamation)
 
     End Sub
 
