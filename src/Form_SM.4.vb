@@ -72,7 +72,7 @@ MyErrorHandler:
         Dim smIndex As Short
         Dim WriteLogFileNumberTemp As Short
         Dim smValue As Integer
-        Dim smValueTemp As Short
+        Dim smValueTemp As Integer
 
         On Error GoTo MyErrorHandler
 
@@ -84,7 +84,7 @@ MyErrorHandler:
             ReDim g_CrcData.StrBuf(g_CommVar.TrsCmdLen - 1)
             g_CrcData.StrBuf(2) = &H4A
             For smIndex = 0 To 127
-                ' Each value passes through a Short, so text outside -32768..32767 or non-numeric
+                ' Each value passes through an Integer, so text outside the Integer range or non-numeric
                 ' text raises an error. Control then jumps to the log handler and SendCommand is
                 ' never reached.
                 smValueTemp = CInt(Trim(txt_sm(smIndex).Text))

@@ -44,7 +44,7 @@ Public Class LinkTests
         Ui(Sub()
                form.Show()
                For i = 0 To 127
-                   form.txt_sm(i).Text = CStr(i * 250 - 16000 + link)
+                   form.txt_sm(i).Text = CStr(i * 250000 - 16000000 + link)
                Next
            End Sub)
         Run(form.bt_writeSM)
@@ -52,7 +52,7 @@ Public Class LinkTests
         Assert.Equal("0", Ui(Function() form.txt_sm(127).Text))
         Run(form.bt_readSM)
         For i = 0 To 127
-            Assert.Equal(CStr(i * 250 - 16000 + link), Ui(Function() form.txt_sm(i).Text))
+            Assert.Equal(CStr(i * 250000 - 16000000 + link), Ui(Function() form.txt_sm(i).Text))
         Next
     End Sub
 
