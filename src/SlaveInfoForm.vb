@@ -56,6 +56,8 @@ Friend Class SlaveInfoForm
             txtAddr(i).Enabled = False
             txtScanTime(i).Enabled = False
             txtScanNo(i).Enabled = False
+            ComboSlave(i).Enabled = False
+            ComboCommType(i).Enabled = False
             ' Clears the green edit highlight back to plain gray.
             Label6(i).BackColor = System.Drawing.ColorTranslator.FromOle(RGB(212, 208, 200))
         Next i
