@@ -174,6 +174,7 @@ Friend Class Form1
 		Exit Sub
 ErrHandler:
 		WriteErrorLog("RunCommand(Form1)")
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 
 	''' <summary>Appends the current error to DUT7000ErrorLog.ini, as the windows do.</summary>

@@ -1083,6 +1083,7 @@ ErrHandler:
 		Exit Sub
 ErrHandler:
 		Form1.WriteErrorLog("WriteResend(Form_Resend)")
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 
 	Private Sub PutGroup(ByVal buf() As Byte, ByVal n As Short, ByVal cbProtocol As System.Windows.Forms.ComboBox, ByVal cbInf As System.Windows.Forms.ComboBox, ByVal txtSerial As System.Windows.Forms.TextBox, ByVal txtIp0 As System.Windows.Forms.TextBox, ByVal txtIp1 As System.Windows.Forms.TextBox, ByVal txtIp2 As System.Windows.Forms.TextBox, ByVal txtIp3 As System.Windows.Forms.TextBox, ByVal txtPort As System.Windows.Forms.TextBox)

@@ -115,5 +115,6 @@ LineError:
 		FileOpen(iFile, "DUT7000ErrorLog.ini", OpenMode.Append)
 		PrintLine(iFile, """" & VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""" & "," & """" & Err.Description & """", """" & "DistributeVoltMeas(Form1)" & """" & "," & """" & My.Application.Info.Title & """")
 		FileClose(iFile)
+		MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 	End Sub
 End Class

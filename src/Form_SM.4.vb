@@ -112,6 +112,7 @@ MyErrorHandler:
         FileOpen(WriteLogFileNumberTemp, "DUT7000ErrorLog.ini", OpenMode.Append)
         PrintLine(WriteLogFileNumberTemp, """" & VB6.Format(Now, "YYYY-MM-DD HH:MM:SS") & """", """信息""", """" & Err.Description & """", """DistributeVoltMeas(Form1)""", """" & My.Application.Info.Title & """")
         FileClose(WriteLogFileNumberTemp)
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
