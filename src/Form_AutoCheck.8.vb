@@ -8,7 +8,7 @@ Partial Friend Class Form_AutoCheck
 
 	Private Sub WriteTFM_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles WriteTFM.Click
 		Dim I As Short
-		On Error GoTo Err_Renamed
+		On Error GoTo ErrorHandler
 
 		If g_SetWhichType <> 1 Then
 			MsgBox("请先设置电流型!")
@@ -42,7 +42,7 @@ Partial Friend Class Form_AutoCheck
 		g_ManualAdjust = True
 
 		Exit Sub
-Err_Renamed: 
+ErrorHandler: 
 		Dim Filenumt As Short
 		' FreeFile gives an unused file number. The log line is appended as quoted,
 		' comma-separated fields with a timestamp, the error text and the handler name.
@@ -120,7 +120,7 @@ Err_Renamed:
 
 	Private Sub ManualCheck20V_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ManualCheck20V.Click
 
-		On Error GoTo Err_Renamed
+		On Error GoTo ErrorHandler
 
 		If g_SetWhichType <> 2 Then
 			MsgBox("请先设置电压型!")
@@ -151,7 +151,7 @@ Err_Renamed:
 		g_CheckType = 2
 		Form1.Timer1.Enabled = True
 		Exit Sub
-Err_Renamed: 
+ErrorHandler: 
 		Dim Filenumt As Short
 		Filenumt = FreeFile
 		FileOpen(Filenumt, "DUT7000ErrorLog.ini", OpenMode.Append) 'YYYY-MM-DD HH:MM:SS
