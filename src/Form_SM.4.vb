@@ -72,7 +72,6 @@ MyErrorHandler:
         Dim smIndex As Short
         Dim WriteLogFileNumberTemp As Short
         Dim smValue As Integer
-        Dim smValueTemp As Integer
 
         On Error GoTo MyErrorHandler
 
@@ -84,23 +83,18 @@ MyErrorHandler:
             ReDim g_CrcData.StrBuf(g_CommVar.TrsCmdLen - 1)
             g_CrcData.StrBuf(2) = &H4A
             For smIndex = 0 To 127
-                ' Each value passes through an Integer, so text outside the Integer range or non-numeric
-                ' text raises an error. Control then jumps to the log handler and SendCommand is
-                ' never reached.
-                smValueTemp = CInt(Trim(txt_sm(smIndex).Text))
-                smValue = smValueTemp
+                ' Text outside the Integer range or non-numeric text raises an error. Control then
+                ' jumps to the handler and SendCommand is never reached.
+                smValue = CInt(Trim(txt_sm(smIndex).Text))
                 CopyMemoryIntToByte(g_CrcData.StrBuf(3 + smIndex * 4), smValue, 4)
-                smValueTemp = smValue
             Next smIndex
             Form1.SendCommand()
         Else
             ' Exactly 128 four-byte values with no header: register n starts at byte n*4.
             ReDim g_WriteData(511)
             For smIndex = 0 To 127
-                smValueTemp = CInt(Trim(txt_sm(smIndex).Text))
-                smValue = smValueTemp
+                smValue = CInt(Trim(txt_sm(smIndex).Text))
                 CopyMemoryIntToByte(g_WriteData(smIndex * 4), smValue, 4)
-                smValueTemp = smValue
             Next smIndex
             Form1.WriteCmd()
         End If
