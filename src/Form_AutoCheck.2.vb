@@ -38,34 +38,34 @@ Partial Friend Class Form_AutoCheck
         ' and 213 twice.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 14
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = 210
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = AQ_AI_R
             ' These four passes fill ControlVar-10 to ControlVar-13 with 213, which completes the
             ' 14 reserved slots.
             For nCmdTimes = 0 To 3 Step 1
-                g_CommVar.ControlNumber(g_CommVar.ControlVar - 10 - nCmdTimes) = 213
+                g_CommVar.ControlNumber(g_CommVar.ControlVar - 10 - nCmdTimes) = WRITE_OUT_FZ
             Next nCmdTimes
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = 210
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = AQ_AI_R
             For nCmdTimes = 0 To 3 Step 1
-                g_CommVar.ControlNumber(g_CommVar.ControlVar - 10 - nCmdTimes) = 213
+                g_CommVar.ControlNumber(g_CommVar.ControlVar - 10 - nCmdTimes) = WRITE_OUT_FZ
             Next nCmdTimes
         End If
 
@@ -104,35 +104,35 @@ ErrHandle:
         ' 14 written out one by one.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 14
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 10) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 11) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 12) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 13) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 10) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 11) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 12) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 13) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 10) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 11) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 12) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 13) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 4) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 5) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 6) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 7) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 8) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 9) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 10) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 11) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 12) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 13) = WRITE_OUT_FZ
         End If
 
         ' Adjust type 2 marks voltage, which matches the g_SetWhichType 2 check above.
@@ -252,12 +252,12 @@ ErrHandle:
                 ' ControlVar is advanced before each write, so the first command lands in the slot
                 ' just after the previous end of the queue.
                 g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-                g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+                g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
             Next j
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 212
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = DQ_To_AQ
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
         Next
 
         g_CheckType = 3
@@ -308,13 +308,13 @@ ErrHandle:
         ' Reserve three slots. In ascending order they hold 210, then 213 twice.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 3
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         End If
 
         ' Manual type 1 is zero and 2 is full scale. Adjust type 1 is current.
@@ -357,13 +357,13 @@ ErrHandle:
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 3
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         End If
 
         ' Manual type 2 marks full scale for the current type.
@@ -405,13 +405,13 @@ ErrHandle:
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 3
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         End If
 
         ' Zero point for the voltage type, so adjust type is 2.

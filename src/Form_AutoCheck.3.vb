@@ -39,13 +39,13 @@ Partial Friend Class Form_AutoCheck
         ' Both branches queue identical commands, so g_bCOM does not change what is sent from
         ' here.
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 210
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = AQ_AI_R
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
         End If
 
         ' The command queue is filled before these flags are set. Adjustment starts at step 1.
@@ -90,9 +90,9 @@ Err_:
         ' Two commands are queued in order, 210 then 202. Each slot is claimed by incrementing
         ' ControlVar before writing.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
 
         g_RecordManualTimes = 1
         g_CheckType = 1
@@ -121,9 +121,9 @@ Err_:
             Exit Sub
         End If
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
         g_RecordManualTimes = 1
         g_CheckType = 2
         Exit Sub
@@ -154,9 +154,9 @@ Err_:
         End If
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
 
         ' The commands match the 10 check; only g_RecordManualTimes (2 here, 1 there) tells the
         ' two apart.
@@ -194,11 +194,11 @@ Err_:
         ' DQ checks queue three commands, 210, 212 and 211, where the current and voltage checks
         ' queue two.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 212
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = DQ_To_AQ
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 
         g_RecordManualTimes = 0
 
@@ -233,11 +233,11 @@ Err_:
         End If
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 212
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = DQ_To_AQ
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 
         ' The commands match the low check; g_RecordManualTimes of 1 instead of 0 is the only
         ' difference.
@@ -271,9 +271,9 @@ Err_:
         End If
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
         g_RecordManualTimes = 0
         g_CheckType = 1
         ' Of the check buttons on this form, only the two 0 checks enable Form1.Timer1.
@@ -304,10 +304,10 @@ Err_:
         End If
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
 
         g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-        g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+        g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
         g_RecordManualTimes = 0
         g_CheckType = 2
         Form1.Timer1.Enabled = True
@@ -335,20 +335,20 @@ Err_:
         ' makes no difference here.
         If g_bCOM Then
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
             g_DOState = 0
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
         Else
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
             g_DOState = 0
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
         End If
         ' Both counters are cleared so no count from the previously set type carries over.
         g_RecordTimes = 0

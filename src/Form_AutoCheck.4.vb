@@ -27,28 +27,28 @@ Partial Friend Class Form_AutoCheck
             ' ControlVar is incremented before the slot is written, so it always points at the
             ' last filled slot and queued entries start at index 1.
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 205
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_MVZF_R
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
 			
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
 			' Current mode uses g_DOState 1 and voltage mode uses 0. The value is set before 211
 			' is queued.
 			g_DOState = 1
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 		Else
            g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 205
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_MVZF_R
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
 			
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
 			g_DOState = 1
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 		End If
 		
 		' Both counters restart from zero whenever the output type changes.
@@ -91,10 +91,10 @@ ErrHand:
              ' commands.
              For k = 0 To g_ReadAIWTimes
                  g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-                 g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+                 g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
              Next k
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-             g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+             g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
         Next i
 		
 		g_CheckType = 1
@@ -169,10 +169,10 @@ ErrHand:
 
         If (g_bCOM) Then
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
         Else
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
         End If
 
 
@@ -231,10 +231,10 @@ ErrHand:
         For i = 0 To 2
             For k = 0 To g_ReadAIWTimes
                 g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-                g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+                g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
             Next k
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
         Next i
 
         g_CheckType = 2
@@ -266,26 +266,26 @@ ErrHand:
 
         If (g_bCOM) Then
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 205
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_MVZF_R
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
 
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
             g_DOState = 0
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
         Else
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 205
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_MVZF_R
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 203
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_R
 
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 204
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_TYPE_W
             g_DOState = 0
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
         End If
 
         g_RecordTimes = 0

@@ -221,7 +221,7 @@ L0:
             ' ControlVar is advanced before the store, so 210 goes into the next free slot.
             ' ControlNumber must have room for that index.
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         ElseIf g_AutoAdjust Then
             For t_cnt = 0 To 1
                 t_index = t_cnt * 2
@@ -258,7 +258,7 @@ L0:
                 End If
             Next t_cnt
             g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
         End If
         Call CheckMVDQ() '判断电压或者电流输出值是否为零
         Exit Sub

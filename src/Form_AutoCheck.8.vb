@@ -25,15 +25,15 @@ Partial Friend Class Form_AutoCheck
 		' queued 213.
 		g_CommVar.ControlVar = g_CommVar.ControlVar + 4
 		If g_bCOM Then
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = WRITE_OUT_FZ
 		Else
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
-			g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = WRITE_OUT_FZ
+			g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = WRITE_OUT_FZ
 		End If
 
 		g_ManualType = 3
@@ -67,15 +67,15 @@ ErrorHandler:
         ' Reserve four slots, then fill them backwards, so ControlVar ends on the last queued 213.
         g_CommVar.ControlVar = g_CommVar.ControlVar + 4
         If g_bCOM Then
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = WRITE_OUT_FZ
         Else
-            g_CommVar.ControlNumber(g_CommVar.ControlVar) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = 213
-            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = 213
+            g_CommVar.ControlNumber(g_CommVar.ControlVar) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 1) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 2) = WRITE_OUT_FZ
+            g_CommVar.ControlNumber(g_CommVar.ControlVar - 3) = WRITE_OUT_FZ
         End If
         g_ManualType = 3
         g_AdjustType = 2
@@ -90,10 +90,10 @@ ErrorHandler:
 		If Text1.Text = "通讯超时" Then Exit Sub
 		If g_bCOM Then
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
 		Else
 			g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-			g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+			g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
 		End If
 
 		' 212 and 211 are queued only after a manual check has set g_RecordManualTimes to 1 in
@@ -101,14 +101,14 @@ ErrorHandler:
 		If g_RecordManualTimes = 1 And g_SetWhichType = 3 Then
 			If g_bCOM Then
 				g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-				g_CommVar.ControlNumber(g_CommVar.ControlVar) = 212
+				g_CommVar.ControlNumber(g_CommVar.ControlVar) = DQ_To_AQ
 				g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-				g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+				g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 			Else
 				g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-				g_CommVar.ControlNumber(g_CommVar.ControlVar) = 212
+				g_CommVar.ControlNumber(g_CommVar.ControlVar) = DQ_To_AQ
 				g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-				g_CommVar.ControlNumber(g_CommVar.ControlVar) = 211
+				g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_DQ_W
 			End If
 		End If
 
@@ -143,9 +143,9 @@ ErrorHandler:
 
 		' Commands run in queue order: 210 first, then 202.
 		g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-		g_CommVar.ControlNumber(g_CommVar.ControlVar) = 210
+		g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_AI_R
 		g_CommVar.ControlVar = g_CommVar.ControlVar + 1
-		g_CommVar.ControlNumber(g_CommVar.ControlVar) = 202
+		g_CommVar.ControlNumber(g_CommVar.ControlVar) = AQ_OUT_W
 		g_RecordManualTimes = 2
 
 		g_CheckType = 2
